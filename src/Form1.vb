@@ -1,0 +1,4 @@
+Public Class Form1
+    Inherits Global.System.Windows.Forms.Form
+
+End Class
